@@ -1,0 +1,81 @@
+Imports System.Math
+
+Public Class Form1
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        RatioV.Text = ""
+        RatioT.Text = ""
+        RatioQ.Text = ""
+        RatioA.Text = ""
+        RatioS.Text = ""
+        RatioE.Text = ""
+        RatioF.Text = ""
+        RatioP.Text = ""
+        RatioM.Text = ""
+        RatioW.Text = ""
+        RatioN.Text = ""
+        ' Matching default densities make Dr = 1.
+        DensityM.Text = "1.01"
+        DensityP.Text = "1.01"
+        ScaleL.Text = ""
+        ScaleY.Text = ""
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Double.Parse throws on blank or non-numeric text and follows the current culture's decimal
+    ''' separator; after a reset the two scale boxes are empty.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim Md As Double = Double.Parse(DensityM.Text)
+        Dim Dp As Double = Double.Parse(DensityP.Text)
+        Dim Lr As Double = Double.Parse(ScaleL.Text)
+        Dim Yr As Double = Double.Parse(ScaleY.Text)
+
+
+        Dim Ar As Double = Lr
+        Dim Sr As Double = Yr
+        Dim Dr As Double = Dp / Md
+        ' Example: Lr = 100, Yr = 25 gives Vr = 5, Tr = 20, Qr = 12500.
+        Dim Vr As Double = Sqrt(Sr)
+        Dim Tr As Double = Lr / Sqrt(Sr)
+        Dim Qr As Double = Lr * Sr ^ 1.5
+        Dim AccR As Double = Sr / Lr
+        Dim Fr As Double = Lr * Lr * Sr * Dr
+        Dim Pr As Double = Lr * Lr * Sr * Dr
+        Dim Mr As Double = Sr * Dr
+        Dim Er As Double = Fr * Vr
+        Dim Wr As Double = Pr * Sr
+        Dim Nr As Double
+        Dim Wr1 As Double = Wr / Tr
+        ' When Sr equals Lr the general formula reduces to Sr^(1/6), so both branches agree; e.g.
+        ' Sr = Lr = 64 gives Nr = 2.
+        If Sr <> Lr Then
+            Nr = (1 / Vr) * (Sr ^ (2 / 3)) * Sqrt(Sr / Lr)
+        End If
+        If Sr = Lr Then
+            Nr = Sr ^ (1 / 6)
+        End If
+
+        RatioV.Text = Vr.ToString("f5")
+        RatioT.Text = Tr.ToString("f5")
+        RatioQ.Text = Qr.ToString("f5")
+        RatioA.Text = AccR.ToString("f5")
+        RatioS.Text = Fr.ToString("f5")
+        RatioE.Text = Wr.ToString("f5")
+        RatioF.Text = Pr.ToString("f5")
+        RatioP.Text = Mr.ToString("f5")
+        RatioM.Text = Er.ToString("f5")
+        RatioW.Text = Wr1.ToString("f5")
+        RatioN.Text = Nr.ToString("f5")
+    End Sub
+
+    Private Sub DensityP_TextChanged(sender As Object, e As EventArgs) Handles DensityP.TextChanged
+
+    End Sub
+
+End Class
