@@ -6,7 +6,7 @@ Public Class Form1Tests
         Return form.Controls(name)
     End Function
 
-    ' Starts Form1 as the program does, fills the scales and clicks the compute button.
+    ' Starts Form1 as the program does, fills the inputs and clicks the compute button.
     Private Shared Function Compute(scaleL As String, scaleY As String, Optional densityP As String = "1.01") As Form1
         Dim form As New Form1()
         form.Show()
