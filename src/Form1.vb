@@ -27,14 +27,16 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Double.Parse throws on blank or non-numeric text and follows the current culture's decimal
-    ''' separator; after a reset the two scale boxes are empty.
+    ''' Blank or non-numeric input is reported and nothing is computed; numbers follow the current
+    ''' culture's decimal separator. After a reset the two scale boxes are empty.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim Md As Double = Double.Parse(DensityM.Text)
-        Dim Dp As Double = Double.Parse(DensityP.Text)
-        Dim Lr As Double = Double.Parse(ScaleL.Text)
-        Dim Yr As Double = Double.Parse(ScaleY.Text)
+        Dim Md, Dp, Lr, Yr As Double
+        If Not (Double.TryParse(DensityM.Text, Md) And Double.TryParse(DensityP.Text, Dp) And
+                Double.TryParse(ScaleL.Text, Lr) And Double.TryParse(ScaleY.Text, Yr)) Then
+            MessageBox.Show("請在輸入條件中填入數字")
+            Return
+        End If
 
 
         Dim Ar As Double = Lr

@@ -49,10 +49,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ComputeAfterResetThrowsOnBlankScales()
+    Public Sub ComputeAfterResetReportsBlankScales()
         Using form = Compute("100", "25")
             CType(Box(form, "Button2"), Button).PerformClick()
-            Assert.Throws(Of FormatException)(Sub() CType(Box(form, "Button1"), Button).PerformClick())
+            Dim dialogs = 0
+            Dim closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each open In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            dialogs += 1
+                                            open.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            CType(Box(form, "Button1"), Button).PerformClick()
+            closer.Stop()
+            Assert.Equal(1, dialogs)
+            Assert.Equal("", Box(form, "RatioV").Text)
         End Using
     End Sub
 End Class
