@@ -39,7 +39,6 @@ Public Class Form1
         End If
 
 
-        Dim Ar As Double = Lr
         Dim Sr As Double = Yr
         Dim Dr As Double = Dp / Md
         ' Example: Lr = 100, Yr = 25 gives Vr = 5, Tr = 20, Qr = 12500.
