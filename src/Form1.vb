@@ -39,27 +39,26 @@ Public Class Form1
         End If
 
 
-        Dim Sr As Double = Yr
         Dim Dr As Double = Dp / Md
         ' Example: Lr = 100, Yr = 25 gives Vr = 5, Tr = 20, Qr = 12500.
-        Dim Vr As Double = Sqrt(Sr)
-        Dim Tr As Double = Lr / Sqrt(Sr)
-        Dim Qr As Double = Lr * Sr ^ 1.5
-        Dim AccR As Double = Sr / Lr
-        Dim Fr As Double = Lr * Lr * Sr * Dr
-        Dim Pr As Double = Lr * Lr * Sr * Dr
-        Dim Mr As Double = Sr * Dr
+        Dim Vr As Double = Sqrt(Yr)
+        Dim Tr As Double = Lr / Sqrt(Yr)
+        Dim Qr As Double = Lr * Yr ^ 1.5
+        Dim AccR As Double = Yr / Lr
+        Dim Fr As Double = Lr * Lr * Yr * Dr
+        Dim Pr As Double = Lr * Lr * Yr * Dr
+        Dim Mr As Double = Yr * Dr
         Dim Er As Double = Fr * Vr
-        Dim Wr As Double = Pr * Sr
+        Dim Wr As Double = Pr * Yr
         Dim Nr As Double
         Dim Wr1 As Double = Wr / Tr
-        ' When Sr equals Lr the general formula reduces to Sr^(1/6), so both branches agree; e.g.
-        ' Sr = Lr = 64 gives Nr = 2.
-        If Sr <> Lr Then
-            Nr = (1 / Vr) * (Sr ^ (2 / 3)) * Sqrt(Sr / Lr)
+        ' When Yr equals Lr the general formula reduces to Yr^(1/6), so both branches agree; e.g.
+        ' Yr = Lr = 64 gives Nr = 2.
+        If Yr <> Lr Then
+            Nr = (1 / Vr) * (Yr ^ (2 / 3)) * Sqrt(Yr / Lr)
         End If
-        If Sr = Lr Then
-            Nr = Sr ^ (1 / 6)
+        If Yr = Lr Then
+            Nr = Yr ^ (1 / 6)
         End If
 
         RatioV.Text = Vr.ToString("f5")
