@@ -45,13 +45,13 @@ Public Class Form1
         Dim Tr As Double = Lr / Sqrt(Yr)
         Dim Qr As Double = Lr * Yr ^ 1.5
         Dim AccR As Double = Yr / Lr
+        Dim Sr As Double = Lr * Lr * Yr * Dr
         Dim Fr As Double = Lr * Lr * Yr * Dr
-        Dim Pr As Double = Lr * Lr * Yr * Dr
-        Dim Mr As Double = Yr * Dr
-        Dim Er As Double = Fr * Vr
-        Dim Wr As Double = Pr * Yr
+        Dim Pr As Double = Yr * Dr
+        Dim Mr As Double = Sr * Vr
+        Dim Er As Double = Fr * Yr
         Dim Nr As Double
-        Dim Wr1 As Double = Wr / Tr
+        Dim Wr As Double = Er / Tr
         ' When Yr equals Lr the general formula reduces to Yr^(1/6), so both branches agree; e.g.
         ' Yr = Lr = 64 gives Nr = 2.
         If Yr <> Lr Then
@@ -65,12 +65,12 @@ Public Class Form1
         RatioT.Text = Tr.ToString("f5")
         RatioQ.Text = Qr.ToString("f5")
         RatioA.Text = AccR.ToString("f5")
-        RatioS.Text = Fr.ToString("f5")
-        RatioE.Text = Wr.ToString("f5")
-        RatioF.Text = Pr.ToString("f5")
-        RatioP.Text = Mr.ToString("f5")
-        RatioM.Text = Er.ToString("f5")
-        RatioW.Text = Wr1.ToString("f5")
+        RatioS.Text = Sr.ToString("f5")
+        RatioE.Text = Er.ToString("f5")
+        RatioF.Text = Fr.ToString("f5")
+        RatioP.Text = Pr.ToString("f5")
+        RatioM.Text = Mr.ToString("f5")
+        RatioW.Text = Wr.ToString("f5")
         RatioN.Text = Nr.ToString("f5")
     End Sub
 
